@@ -1,8 +1,8 @@
 Imports System.ComponentModel
 Imports System.Data.Common
-Imports System.Data.Metadata.Edm
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Metadata.Edm
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
 

@@ -1,11 +1,11 @@
 Option Strict On
 Option Explicit On
 
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="aspnet_Users")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="aspnet_Users")>  _
 <Global.System.Serializable()>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>  _
 Public Class aspnet_Users
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -36,7 +36,7 @@ Public Class aspnet_Users
     '''<summary>
     ''' There are no comments for ApplicationId in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ApplicationId() As Global.System.Guid
         Get
@@ -44,7 +44,7 @@ Public Class aspnet_Users
         End Get
         Set
             Me.ReportPropertyChanging("ApplicationId")
-            Me._ApplicationId = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._ApplicationId = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("ApplicationId")
         End Set
     End Property
@@ -53,7 +53,7 @@ Public Class aspnet_Users
     '''<summary>
     ''' There are no comments for UserId in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property UserId() As Global.System.Guid
         Get
@@ -62,7 +62,7 @@ Public Class aspnet_Users
         Set
             If (Me._UserId <> value) Then
                 Me.ReportPropertyChanging("UserId")
-                Me._UserId = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._UserId = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("UserId")
             End If
         End Set
@@ -72,7 +72,7 @@ Public Class aspnet_Users
     '''<summary>
     ''' There are no comments for UserName in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property UserName() As String
         Get
@@ -80,7 +80,7 @@ Public Class aspnet_Users
         End Get
         Set
             Me.ReportPropertyChanging("UserName")
-            Me._UserName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+            Me._UserName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("UserName")
         End Set
     End Property
@@ -89,7 +89,7 @@ Public Class aspnet_Users
     '''<summary>
     ''' There are no comments for LoweredUserName in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property LoweredUserName() As String
         Get
@@ -97,7 +97,7 @@ Public Class aspnet_Users
         End Get
         Set
             Me.ReportPropertyChanging("LoweredUserName")
-            Me._LoweredUserName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+            Me._LoweredUserName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("LoweredUserName")
         End Set
     End Property
@@ -106,7 +106,7 @@ Public Class aspnet_Users
     '''<summary>
     ''' There are no comments for MobileAlias in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MobileAlias() As String
         Get
@@ -114,7 +114,7 @@ Public Class aspnet_Users
         End Get
         Set
             Me.ReportPropertyChanging("MobileAlias")
-            Me._MobileAlias = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._MobileAlias = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("MobileAlias")
         End Set
     End Property
@@ -123,7 +123,7 @@ Public Class aspnet_Users
     '''<summary>
     ''' There are no comments for IsAnonymous in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property IsAnonymous() As Boolean
         Get
@@ -131,7 +131,7 @@ Public Class aspnet_Users
         End Get
         Set
             Me.ReportPropertyChanging("IsAnonymous")
-            Me._IsAnonymous = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._IsAnonymous = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("IsAnonymous")
         End Set
     End Property
@@ -140,7 +140,7 @@ Public Class aspnet_Users
     '''<summary>
     ''' There are no comments for LastActivityDate in the schema.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property LastActivityDate() As Date
         Get
@@ -148,7 +148,7 @@ Public Class aspnet_Users
         End Get
         Set
             Me.ReportPropertyChanging("LastActivityDate")
-            Me._LastActivityDate = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._LastActivityDate = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("LastActivityDate")
         End Set
     End Property
@@ -161,16 +161,16 @@ Public Class aspnet_Users
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Xml.Serialization.XmlIgnore()>  _
     Public Property aspnet_Applications() As aspnet_Applications
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications").Value = value
         End Set
     End Property
     
@@ -179,13 +179,13 @@ Public Class aspnet_Users
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property aspnet_ApplicationsReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of aspnet_Applications)
+    Public Property aspnet_ApplicationsReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of aspnet_Applications)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of aspnet_Applications)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications", value)
             End If
         End Set
     End Property
@@ -193,16 +193,16 @@ Public Class aspnet_Users
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Xml.Serialization.XmlIgnore()>  _
     Public Property aspnet_Membership() As aspnet_Membership
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership").Value = value
         End Set
     End Property
     
@@ -211,13 +211,13 @@ Public Class aspnet_Users
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property aspnet_MembershipReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of aspnet_Membership)
+    Public Property aspnet_MembershipReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of aspnet_Membership)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__UserI__22AA2996", "aspnet_Membership", value)
             End If
         End Set
     End Property
@@ -225,17 +225,17 @@ Public Class aspnet_Users
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Pe__UserI__693CA210", "aspnet_PersonalizationPerUser"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Pe__UserI__693CA210", "aspnet_PersonalizationPerUser"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Xml.Serialization.XmlIgnore()>  _
-    Public Property aspnet_PersonalizationPerUser() As Global.System.Data.Objects.DataClasses.EntityCollection(Of aspnet_PersonalizationPerUser)
+    Public Property aspnet_PersonalizationPerUser() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of aspnet_PersonalizationPerUser)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_PersonalizationPerUser)("aspnetdbModel.FK__aspnet_Pe__UserI__693CA210", "aspnet_PersonalizationPerUser")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_PersonalizationPerUser)("aspnetdbModel.FK__aspnet_Pe__UserI__693CA210", "aspnet_PersonalizationPerUser")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_PersonalizationPerUser)("aspnetdbModel.FK__aspnet_Pe__UserI__693CA210", "aspnet_PersonalizationPerUser", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_PersonalizationPerUser)("aspnetdbModel.FK__aspnet_Pe__UserI__693CA210", "aspnet_PersonalizationPerUser", value)
             End If
         End Set
     End Property
@@ -243,16 +243,16 @@ Public Class aspnet_Users
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Xml.Serialization.XmlIgnore()>  _
     Public Property aspnet_Profile() As aspnet_Profile
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile").Value = value
         End Set
     End Property
     
@@ -261,13 +261,13 @@ Public Class aspnet_Users
     '''</summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.ComponentModel.Browsable(false)>  _
-    Public Property aspnet_ProfileReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of aspnet_Profile)
+    Public Property aspnet_ProfileReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of aspnet_Profile)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of aspnet_Profile)("aspnetdbModel.FK__aspnet_Pr__UserI__38996AB5", "aspnet_Profile", value)
             End If
         End Set
     End Property
@@ -275,17 +275,17 @@ Public Class aspnet_Users
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "aspnet_UsersInRoles", "aspnet_Roles"),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "aspnet_UsersInRoles", "aspnet_Roles"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Xml.Serialization.XmlIgnore()>  _
-    Public Property aspnet_Roles() As Global.System.Data.Objects.DataClasses.EntityCollection(Of aspnet_Roles)
+    Public Property aspnet_Roles() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of aspnet_Roles)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Roles)("aspnetdbModel.aspnet_UsersInRoles", "aspnet_Roles")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Roles)("aspnetdbModel.aspnet_UsersInRoles", "aspnet_Roles")
         End Get
         Set
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Roles)("aspnetdbModel.aspnet_UsersInRoles", "aspnet_Roles", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Roles)("aspnetdbModel.aspnet_UsersInRoles", "aspnet_Roles", value)
             End If
         End Set
     End Property
@@ -297,11 +297,11 @@ End Class
 '''<summary>
 ''' No Metadata Documentation available.
 '''</summary>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="aspnet_WebEvent_Events")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="aspnet_WebEvent_Events")>  _
 <Global.System.Serializable()>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>  _
 Public Class aspnet_WebEvent_Events
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -338,7 +338,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventId() As String
         Get
@@ -347,7 +347,7 @@ Public Class aspnet_WebEvent_Events
         Set
             If (Me._EventId <> value) Then
                 Me.ReportPropertyChanging("EventId")
-                Me._EventId = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+                Me._EventId = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
                 Me.ReportPropertyChanged("EventId")
             End If
         End Set
@@ -357,7 +357,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventTimeUtc() As Date
         Get
@@ -365,7 +365,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("EventTimeUtc")
-            Me._EventTimeUtc = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._EventTimeUtc = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("EventTimeUtc")
         End Set
     End Property
@@ -374,7 +374,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventTime() As Date
         Get
@@ -382,7 +382,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("EventTime")
-            Me._EventTime = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._EventTime = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("EventTime")
         End Set
     End Property
@@ -391,7 +391,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventType() As String
         Get
@@ -399,7 +399,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("EventType")
-            Me._EventType = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+            Me._EventType = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("EventType")
         End Set
     End Property
@@ -408,7 +408,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventSequence() As Decimal
         Get
@@ -416,7 +416,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("EventSequence")
-            Me._EventSequence = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._EventSequence = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("EventSequence")
         End Set
     End Property
@@ -425,7 +425,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventOccurrence() As Decimal
         Get
@@ -433,7 +433,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("EventOccurrence")
-            Me._EventOccurrence = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._EventOccurrence = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("EventOccurrence")
         End Set
     End Property
@@ -442,7 +442,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventCode() As Integer
         Get
@@ -450,7 +450,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("EventCode")
-            Me._EventCode = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._EventCode = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("EventCode")
         End Set
     End Property
@@ -459,7 +459,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property EventDetailCode() As Integer
         Get
@@ -467,7 +467,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("EventDetailCode")
-            Me._EventDetailCode = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+            Me._EventDetailCode = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
             Me.ReportPropertyChanged("EventDetailCode")
         End Set
     End Property
@@ -476,7 +476,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Message() As String
         Get
@@ -484,7 +484,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("Message")
-            Me._Message = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Message = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Message")
         End Set
     End Property
@@ -493,7 +493,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ApplicationPath() As String
         Get
@@ -501,7 +501,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("ApplicationPath")
-            Me._ApplicationPath = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._ApplicationPath = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("ApplicationPath")
         End Set
     End Property
@@ -510,7 +510,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ApplicationVirtualPath() As String
         Get
@@ -518,7 +518,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("ApplicationVirtualPath")
-            Me._ApplicationVirtualPath = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._ApplicationVirtualPath = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("ApplicationVirtualPath")
         End Set
     End Property
@@ -527,7 +527,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property MachineName() As String
         Get
@@ -535,7 +535,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("MachineName")
-            Me._MachineName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+            Me._MachineName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("MachineName")
         End Set
     End Property
@@ -544,7 +544,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property RequestUrl() As String
         Get
@@ -552,7 +552,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("RequestUrl")
-            Me._RequestUrl = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._RequestUrl = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("RequestUrl")
         End Set
     End Property
@@ -561,7 +561,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ExceptionType() As String
         Get
@@ -569,7 +569,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("ExceptionType")
-            Me._ExceptionType = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._ExceptionType = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("ExceptionType")
         End Set
     End Property
@@ -578,7 +578,7 @@ Public Class aspnet_WebEvent_Events
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Details() As String
         Get
@@ -586,7 +586,7 @@ Public Class aspnet_WebEvent_Events
         End Get
         Set
             Me.ReportPropertyChanging("Details")
-            Me._Details = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Details = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Details")
         End Set
     End Property
@@ -599,11 +599,11 @@ End Class
 '''<summary>
 ''' No Metadata Documentation available.
 '''</summary>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="vw_aspnet_Applications")>  _
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="vw_aspnet_Applications")>  _
 <Global.System.Serializable()>  _
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>  _
 Public Class vw_aspnet_Applications
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -628,7 +628,7 @@ Public Class vw_aspnet_Applications
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ApplicationName() As String
         Get
@@ -637,7 +637,7 @@ Public Class vw_aspnet_Applications
         Set
             If (Me._ApplicationName <> value) Then
                 Me.ReportPropertyChanging("ApplicationName")
-                Me._ApplicationName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+                Me._ApplicationName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
                 Me.ReportPropertyChanged("ApplicationName")
             End If
         End Set
@@ -647,7 +647,7 @@ Public Class vw_aspnet_Applications
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property LoweredApplicationName() As String
         Get
@@ -656,7 +656,7 @@ Public Class vw_aspnet_Applications
         Set
             If (Me._LoweredApplicationName <> value) Then
                 Me.ReportPropertyChanging("LoweredApplicationName")
-                Me._LoweredApplicationName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+                Me._LoweredApplicationName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
                 Me.ReportPropertyChanged("LoweredApplicationName")
             End If
         End Set
@@ -666,7 +666,7 @@ Public Class vw_aspnet_Applications
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property ApplicationId() As Global.System.Guid
         Get
@@ -675,7 +675,7 @@ Public Class vw_aspnet_Applications
         Set
             If (Me._ApplicationId <> value) Then
                 Me.ReportPropertyChanging("ApplicationId")
-                Me._ApplicationId = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                Me._ApplicationId = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 Me.ReportPropertyChanged("ApplicationId")
             End If
         End Set
@@ -685,7 +685,7 @@ Public Class vw_aspnet_Applications
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Description() As String
         Get
@@ -693,7 +693,7 @@ Public Class vw_aspnet_Applications
         End Get
         Set
             Me.ReportPropertyChanging("Description")
-            Me._Description = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Description = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             Me.ReportPropertyChanged("Description")
         End Set
     End Property

@@ -2,9 +2,9 @@ Option Strict Off
 Option Explicit On
 
 Imports System
-Imports System.Data.EntityClient
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 '''<summary>
 '''No Metadata Documentation available.

@@ -1,7 +1,23 @@
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.Objects
+
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmSchemaAttribute()>
+#Region "EDM Relationship Metadata"
+
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Applications", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(aspnet_Applications), "aspnet_Users", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_Users), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Me__Appli__21B6055D", "aspnet_Applications", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(aspnet_Applications), "aspnet_Membership", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_Membership), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Me__UserI__22AA2996", "aspnet_Users", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(aspnet_Users), "aspnet_Membership", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(aspnet_Membership), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Pa__Appli__5AEE82B9", "aspnet_Applications", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(aspnet_Applications), "aspnet_Paths", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_Paths), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Pe__PathI__628FA481", "aspnet_Paths", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(aspnet_Paths), "aspnet_PersonalizationAllUsers", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(aspnet_PersonalizationAllUsers), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Pe__PathI__68487DD7", "aspnet_Paths", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(aspnet_Paths), "aspnet_PersonalizationPerUser", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_PersonalizationPerUser), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Pe__UserI__693CA210", "aspnet_Users", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(aspnet_Users), "aspnet_PersonalizationPerUser", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_PersonalizationPerUser), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Pr__UserI__38996AB5", "aspnet_Users", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(aspnet_Users), "aspnet_Profile", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(aspnet_Profile), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "FK__aspnet_Ro__Appli__440B1D61", "aspnet_Applications", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.One, GetType(aspnet_Applications), "aspnet_Roles", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_Roles), True)>
+<Assembly: Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipAttribute("aspnetdbModel", "aspnet_UsersInRoles", "aspnet_Roles", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_Roles), "aspnet_Users", Global.System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(aspnet_Users))>
+
+#End Region
 
 Partial Public Class database
-    Inherits System.Data.Objects.ObjectContext
+    Inherits System.Data.Entity.Core.Objects.ObjectContext
     '''<summary>
     '''Initializes a new database object using the connection string found in the 'database' section of the application configuration file.
     '''</summary>
@@ -23,7 +39,7 @@ Partial Public Class database
     '''<summary>
     '''Initialize a new database object.
     '''</summary>
-    Public Sub New(ByVal connection As System.Data.EntityClient.EntityConnection)
+    Public Sub New(ByVal connection As System.Data.Entity.Core.EntityClient.EntityConnection)
         MyBase.New(connection, "database")
         Me.ContextOptions.LazyLoadingEnabled = true
         OnContextCreated
@@ -314,9 +330,9 @@ End Class
 '''</summary>
 <Global.System.Serializable(),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="aspnet_Applications")>  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="aspnetdbModel", Name:="aspnet_Applications")>  _
 Partial Public Class aspnet_Applications
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     '''<summary>
     '''Create a new aspnet_Applications object.
     '''</summary>
@@ -332,35 +348,35 @@ Partial Public Class aspnet_Applications
     End Function
 
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
     Public Property ApplicationName() As String
         Get
             Return _ApplicationName
         End Get
         Set
             ReportPropertyChanging("ApplicationName")
-            _ApplicationName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+            _ApplicationName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             ReportPropertyChanged("ApplicationName")
         End Set
     End Property
     Private _ApplicationName As String
 
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false)>  _
     Public Property LoweredApplicationName() As String
         Get
             Return _LoweredApplicationName
         End Get
         Set
             ReportPropertyChanging("LoweredApplicationName")
-            _LoweredApplicationName = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
+            _LoweredApplicationName = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             ReportPropertyChanged("LoweredApplicationName")
         End Set
     End Property
     Private _LoweredApplicationName As String
 
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false)>  _
     Public Property ApplicationId() As System.Guid
         Get
             Return _ApplicationId
@@ -368,7 +384,7 @@ Partial Public Class aspnet_Applications
         Set
             If (_ApplicationId <> value) Then
                 ReportPropertyChanging("ApplicationId")
-                _ApplicationId = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value)
+                _ApplicationId = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value)
                 ReportPropertyChanged("ApplicationId")
             End If
         End Set
@@ -376,14 +392,14 @@ Partial Public Class aspnet_Applications
     Private _ApplicationId As System.Guid
 
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true)>  _
     Public Property Description() As String
         Get
             Return _Description
         End Get
         Set
             ReportPropertyChanging("Description")
-            _Description = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            _Description = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
             ReportPropertyChanged("Description")
         End Set
     End Property
@@ -392,44 +408,44 @@ Partial Public Class aspnet_Applications
     <Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Me__Appli__21B6055D", "aspnet_Membership")>  _
-    Public Property aspnet_Membership() As Global.System.Data.Objects.DataClasses.EntityCollection(Of aspnet_Membership)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Me__Appli__21B6055D", "aspnet_Membership")>  _
+    Public Property aspnet_Membership() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of aspnet_Membership)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__Appli__21B6055D", "aspnet_Membership")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__Appli__21B6055D", "aspnet_Membership")
         End Get
         Set
             If (value IsNot Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__Appli__21B6055D", "aspnet_Membership", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Membership)("aspnetdbModel.FK__aspnet_Me__Appli__21B6055D", "aspnet_Membership", value)
             End If
         End Set
     End Property
 
     <Global.System.Xml.Serialization.XmlIgnore(),  _
      Global.System.Xml.Serialization.SoapIgnore(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Pa__Appli__5AEE82B9", "aspnet_Paths"),  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Pa__Appli__5AEE82B9", "aspnet_Paths"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property aspnet_Paths() As Global.System.Data.Objects.DataClasses.EntityCollection(Of aspnet_Paths)
+    Public Property aspnet_Paths() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of aspnet_Paths)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Paths)("aspnetdbModel.FK__aspnet_Pa__Appli__5AEE82B9", "aspnet_Paths")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Paths)("aspnetdbModel.FK__aspnet_Pa__Appli__5AEE82B9", "aspnet_Paths")
         End Get
         Set
             If (value IsNot Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Paths)("aspnetdbModel.FK__aspnet_Pa__Appli__5AEE82B9", "aspnet_Paths", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Paths)("aspnetdbModel.FK__aspnet_Pa__Appli__5AEE82B9", "aspnet_Paths", value)
             End If
         End Set
     End Property
 
     <Global.System.Xml.Serialization.XmlIgnore(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Ro__Appli__440B1D61", "aspnet_Roles"),  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Ro__Appli__440B1D61", "aspnet_Roles"),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnore()>  _
-    Public Property aspnet_Roles() As Global.System.Data.Objects.DataClasses.EntityCollection(Of aspnet_Roles)
+    Public Property aspnet_Roles() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of aspnet_Roles)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Roles)("aspnetdbModel.FK__aspnet_Ro__Appli__440B1D61", "aspnet_Roles")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Roles)("aspnetdbModel.FK__aspnet_Ro__Appli__440B1D61", "aspnet_Roles")
         End Get
         Set
             If (value IsNot Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Roles)("aspnetdbModel.FK__aspnet_Ro__Appli__440B1D61", "aspnet_Roles", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Roles)("aspnetdbModel.FK__aspnet_Ro__Appli__440B1D61", "aspnet_Roles", value)
             End If
         End Set
     End Property
@@ -437,14 +453,14 @@ Partial Public Class aspnet_Applications
     <Global.System.Xml.Serialization.SoapIgnore(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
      Global.System.Xml.Serialization.XmlIgnore(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Users")>  _
-    Public Property aspnet_Users() As Global.System.Data.Objects.DataClasses.EntityCollection(Of aspnet_Users)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("aspnetdbModel", "FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Users")>  _
+    Public Property aspnet_Users() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of aspnet_Users)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Users)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Users")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of aspnet_Users)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Users")
         End Get
         Set
             If (value IsNot Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Users)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Users", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of aspnet_Users)("aspnetdbModel.FK__aspnet_Us__Appli__0DAF0CB0", "aspnet_Users", value)
             End If
         End Set
     End Property
