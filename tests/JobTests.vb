@@ -61,8 +61,9 @@ Public Class JobTests
         Save(connection, application)
         Using context As New database(connection)
             Dim roles = context.aspnet_Roles.ToList()
+            Dim ann = context.aspnet_Users.Single(Function(u) u.UserName = "Ann")
             For Each role In roles
-                context.aspnet_Users.Single(Function(u) u.UserName = "Ann").aspnet_Roles.Add(role)
+                ann.aspnet_Roles.Add(role)
             Next
             roles.Single(Function(r) r.RoleName = "Readers").aspnet_Users.Add(context.aspnet_Users.Single(Function(u) u.UserName = "Bob"))
             context.SaveChanges()
